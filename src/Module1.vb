@@ -72,7 +72,7 @@ Module Module1
 
     Public Function lireINI(ByVal Entete As String, ByVal Variable As String) As String
 
-        Dim defaut As String
+        Dim defaut As String = ""
 
         Try
 
@@ -81,8 +81,7 @@ Module Module1
 
             Dim i As Integer
 
-            ' defaut is never assigned, so it is passed as null and a missing key, section or file
-            ' yields an empty string.
+            ' defaut is an empty string, so a missing key, section or file yields an empty string.
             i = GetPrivateProfileString(Entete, Variable, defaut, ch, 32768, fichier)
 
 
@@ -90,7 +89,7 @@ Module Module1
 
         Catch
 
-            ' Returns Nothing; callers comparing it with "1" treat it as not set.
+            ' Returns the empty default; callers comparing it with "1" treat it as not set.
             Return defaut
 
         End Try

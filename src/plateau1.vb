@@ -118,6 +118,9 @@ Public Class plateau1
         f.temps1.Text = temps(valtimer1)
         f.temps2.Text = temps(valtimer2)
         f.ShowDialog()
+        ' Under Mono a modal dialog that hides itself, as fin_partie does, leaves the board
+        ' disabled, and a disabled form can't be shown again for the next game.
+        Me.Enabled = True
         Me.DialogResult = DialogResult.OK
     End Sub
 

@@ -56,10 +56,12 @@ int GetPrivateProfileStringA(const char *app, const char *key, const char *def, 
     int in = 0, n;
     snprintf(wapp, sizeof wapp, "%s", app);
     snprintf(wkey, sizeof wkey, "%s", key);
+    app = trim(wapp);
+    key = trim(wkey);
     for (line = strtok(text, "\r\n"); line && !value; line = strtok(NULL, "\r\n")) {
-        if (header(line, trim(wapp), &in)) continue;
+        if (header(line, app, &in) || !in) continue;
         snprintf(copy, sizeof copy, "%s", line);
-        if (in) value = entry(copy, trim(wkey));
+        value = entry(copy, key);
     }
     if (!value) value = (char *)(def ? def : "");
     n = (int)strlen(value);
@@ -78,20 +80,24 @@ int WritePrivateProfileStringA(const char *app, const char *key, const char *val
     if (!out) { free(text); return 0; }
     snprintf(wapp, sizeof wapp, "%s", app);
     snprintf(wkey, sizeof wkey, "%s", key);
+    app = trim(wapp);
+    key = trim(wkey);
     for (line = text; *line; line = next) {
+        int was = in;
         next = line + strcspn(line, "\n");
         if (*next) *next++ = 0;
-        int was = in;
-        if (header(line, trim(wapp), &in)) {
-            if (was && !done) done = fprintf(out, "%s=%s\n", trim(wkey), val);
-        } else if (in && !done && (snprintf(copy, sizeof copy, "%s", line), entry(copy, trim(wkey)))) {
-            done = fprintf(out, "%s=%s\n", trim(wkey), val);
+        snprintf(copy, sizeof copy, "%s", line);
+        if (header(line, app, &in)) {
+            /* The key is missing from its section: it goes at the section's end. */
+            if (was && !done) done = fprintf(out, "%s=%s\n", key, val);
+        } else if (in && !done && entry(copy, key)) {
+            done = fprintf(out, "%s=%s\n", key, val);
             continue;
         }
         fprintf(out, "%s\n", line);
     }
-    if (!done && !in) fprintf(out, "[%s]\n", trim(wapp));
-    if (!done) fprintf(out, "%s=%s\n", trim(wkey), val);
+    if (!done && !in) fprintf(out, "[%s]\n", app);
+    if (!done) fprintf(out, "%s=%s\n", key, val);
     fclose(out);
     free(text);
     return 1;

@@ -76,7 +76,8 @@ Public Class Demarrage
                 "choix du mode|seul|0", "mode|entrainement|1", "choix des operations|addition|0", _
                 "choix des operations|soustraction|1", "choix des operations|division|1", "choix des operations|multiplication|0", _
                 "joueurs|nom1|Anna", "joueurs|nom2|Marco", "joueurs|nom3|Robot", "dificulte|niveau|7"}
-            ecrireINI(reglage.Split("|"c)(0), reglage.Split("|"c)(1), reglage.Split("|"c)(2))
+            Dim champs() As String = reglage.Split("|"c)
+            ecrireINI(champs(0), champs(1), champs(2))
         Next
         Cocher("")
         Demarrer()

@@ -61,7 +61,7 @@ Module Module1
     'Ecriture d'entrée dans un fichier INI
 
 
-    Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Long)
+    Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Integer)
 
     ''' <summary>
     ''' ChangeExtension replaces the executable's extension, so "game.exe" becomes

@@ -3,7 +3,7 @@
 ''' dialog b has been closed.
 ''' </summary>
 Public Class form1
-    Declare Function BlockInput Lib "user32" (ByVal fBlockIt As Long) As Long
+    Declare Function BlockInput Lib "user32" (ByVal fBlockIt As Integer) As Integer
 
     Private Sub form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 

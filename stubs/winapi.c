@@ -103,14 +103,14 @@ int WritePrivateProfileStringA(const char *app, const char *key, const char *val
     return 1;
 }
 
-void Sleep(long long milliseconds)
+void Sleep(unsigned int milliseconds)
 {
     struct timespec t = { milliseconds / 1000, (milliseconds % 1000) * 1000000 };
     nanosleep(&t, NULL);
 }
 
 /* There is no input device here to hold: it blocks nothing and says it succeeded. */
-long long BlockInput(long long block)
+int BlockInput(int block)
 {
     (void)block;
     return 1;

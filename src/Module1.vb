@@ -79,10 +79,8 @@ Module Module1
             ' Values longer than the buffer come back truncated.
             Dim ch As New StringBuilder(32768)
 
-            Dim i As Integer
-
             ' defaut is an empty string, so a missing key, section or file yields an empty string.
-            i = GetPrivateProfileString(Entete, Variable, defaut, ch, 32768, fichier)
+            GetPrivateProfileString(Entete, Variable, defaut, ch, ch.Capacity, fichier)
 
 
             Return ch.ToString

@@ -157,14 +157,14 @@ Public Class form1
 
         ' Same rule as the mode above: "1" gives entrainement, "0" gives jeu, anything else
         ' neither.
-        Dim entrainerment As String = lireINI("mode", "entrainement")
-        If entrainerment = "1" Then
+        Dim entrainement As String = lireINI("mode", "entrainement")
+        If entrainement = "1" Then
             b.entrainement.Checked = True
         Else
             b.entrainement.Checked = False
         End If
 
-        If entrainerment = "0" Then
+        If entrainement = "0" Then
             b.jeu.Checked = True
         Else
             b.jeu.Checked = False

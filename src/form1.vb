@@ -171,74 +171,62 @@ Public Class form1
         End If
 
         ' Each operation is checked only when its key is exactly "1".
-        Dim choixaddition As String = lireINI("choix des operations", "addition")
-        If choixaddition = "1" Then
+        If lireINI("choix des operations", "addition") = "1" Then
             b.addition.Checked = True
         Else
             b.addition.Checked = False
         End If
 
-        Dim choixsoustraction As String = lireINI("choix des operations", "soustraction")
-        If choixsoustraction = "1" Then
+        If lireINI("choix des operations", "soustraction") = "1" Then
             b.soustraction.Checked = True
         Else
             b.soustraction.Checked = False
         End If
 
-        Dim choixdivision As String = lireINI("choix des operations", "division")
-        If choixdivision = "1" Then
+        If lireINI("choix des operations", "division") = "1" Then
             b.division.Checked = True
         Else
             b.division.Checked = False
         End If
 
-        Dim choixmultiplication As String = lireINI("choix des operations", "multiplication")
-        If choixmultiplication = "1" Then
+        If lireINI("choix des operations", "multiplication") = "1" Then
             b.multiplication.Checked = True
         Else
             b.multiplication.Checked = False
         End If
 
-        Dim choixfrancais As String = lireINI("langue", "francais")
-        If choixfrancais = "1" Then
+        If lireINI("langue", "francais") = "1" Then
             b.francais.Checked = True
         Else
             b.francais.Checked = False
         End If
 
-        Dim choixallemand As String = lireINI("langue", "allemand")
-        If choixallemand = "1" Then
+        If lireINI("langue", "allemand") = "1" Then
             b.allemand.Checked = True
         Else
             b.allemand.Checked = False
         End If
 
-        Dim choixanglais As String = lireINI("langue", "anglais")
-        If choixanglais = "1" Then
+        If lireINI("langue", "anglais") = "1" Then
             b.anglais.Checked = True
         Else
             b.anglais.Checked = False
         End If
 
-        Dim choixitalien As String = lireINI("langue", "italien")
-        If choixitalien = "1" Then
+        If lireINI("langue", "italien") = "1" Then
             b.italien.Checked = True
         Else
             b.italien.Checked = False
         End If
 
         ' Names and difficulty are copied as read, so a missing key leaves the field empty.
-        Dim nom1 As String = lireINI("joueurs", "nom1")
-        b.nom1.Text = nom1
+        b.nom1.Text = lireINI("joueurs", "nom1")
 
-        Dim nom2 As String = lireINI("joueurs", "nom2")
-        b.nom2.Text = nom2
+        b.nom2.Text = lireINI("joueurs", "nom2")
 
-        Dim nom3 As String = lireINI("joueurs", "nom3")
-        b.nom3.Text = nom3
+        b.nom3.Text = lireINI("joueurs", "nom3")
 
-        Dim dificulte As String = lireINI("dificulte", "niveau")
-        b.dificulte.Text = dificulte
+        b.dificulte.Text = lireINI("dificulte", "niveau")
 
         ' The bar steps through 10, 25, 50, 75 and 100, within the default Maximum of 100, with
         ' 100 ms pauses, for about half a second in all. Each Refresh repaints because Load blocks

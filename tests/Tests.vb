@@ -12,10 +12,9 @@ Module Joueur
     Sub New()
         WindowsFormsSynchronizationContext.AutoInstall = False
         For Each fenetre As Form In New Form() {a, b, c, d, f}
-            Dim cette As Form = fenetre
-            AddHandler cette.VisibleChanged, Sub()
-                                                 If cette.Visible Then cette.BeginInvoke(New MethodInvoker(Sub() quand(cette)()))
-                                             End Sub
+            AddHandler fenetre.VisibleChanged, Sub()
+                                                   If fenetre.Visible Then fenetre.BeginInvoke(New MethodInvoker(Sub() quand(fenetre)()))
+                                               End Sub
         Next
         quand(a) = Sub()
                        For n As Integer = 1 To 10
